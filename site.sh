@@ -1,0 +1,64 @@
+#!/usr/bin/env bash
+# Bill Search: ./site.sh start  serves the site on 127.0.0.1 (Mono's fastcgi server behind nginx);
+#              ./site.sh test   does the same, then runs the tests against it.
+set -euo pipefail
+cd "$(dirname "$0")"
+root=$PWD
+port=${PORT:-8080}
+run=/tmp/billsearch-$port
+export MONO_IOMAP=all
+
+install() {
+    local missing=""
+    for p in mono-devel mono-fastcgi-server4 nginx-light postgresql; do
+        dpkg -s "$p" >/dev/null 2>&1 || missing="$missing $p"
+    done
+    if [ -n "$missing" ]; then
+        apt-get update -q
+        DEBIAN_FRONTEND=noninteractive apt-get install -y -q $missing
+    fi
+    [ -d src/node_modules/jquery ] || npm install --prefix src --no-package-lock --no-audit --no-fund
+}
+
+build() {
+    dotnet build src/App.vbproj -nologo -v q
+}
+
+serve() {
+    mkdir -p "$run"
+    [ -f "$run/nginx.pid" ] && nginx -c "$run/nginx.conf" -s stop 2>/dev/null || true
+    [ -f "$run/fastcgi.pid" ] && kill "$(cat "$run/fastcgi.pid")" 2>/dev/null || true
+    cat > "$run/nginx.conf" <<CONF
+pid $run/nginx.pid;
+error_log $run/nginx-error.log;
+events {}
+http {
+    access_log off;
+    server {
+        listen 127.0.0.1:$port;
+        root $root/src;
+        location / {
+            include /etc/nginx/fastcgi_params;
+            fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
+            fastcgi_param PATH_INFO "";
+            fastcgi_pass 127.0.0.1:$((port + 1));
+        }
+    }
+}
+CONF
+    fastcgi-mono-server4 /applications=/:"$root/src/" /socket=tcp:127.0.0.1:$((port + 1)) > "$run/fastcgi.log" 2>&1 &
+    echo $! > "$run/fastcgi.pid"
+    nginx -c "$run/nginx.conf"
+    url=http://127.0.0.1:$port/Billing/BillingSearch.aspx
+    for _ in $(seq 1 60); do
+        curl -fs -o /dev/null "$url" && break
+        sleep 2
+    done
+    echo "Bill Search: $url"
+}
+
+case "${1:-}" in
+    start) install; build; serve ;;
+    test) install; build; serve; SITE_URL=$url dotnet test tests/Tests.vbproj -nologo ;;
+    *) echo "usage: $0 start|test" >&2; exit 2 ;;
+esac

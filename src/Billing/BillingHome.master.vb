@@ -1,0 +1,5 @@
+Public Class BillingHome
+    Inherits MasterPage
+
+    Public ucAlerts As Alerts
+End Class

@@ -1,0 +1,2 @@
+<%@ Control Inherits="ToolBar" %>
+<div class="ToolBar">Billing <span id="spnToolBarDate" class="ToolBarDate"></span></div>

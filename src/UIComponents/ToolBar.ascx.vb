@@ -1,0 +1,3 @@
+Public Class ToolBar
+    Inherits UserControl
+End Class

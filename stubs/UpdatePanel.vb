@@ -1,0 +1,24 @@
+' Stand-in: Mono's System.Web.UI.UpdatePanel lacks IAttributeAccessor, which the compiled page casts both of its
+' UpdatePanels to. This class (in Namespace ASP, so the page's "New UpdatePanel()" binds to it) is the real panel
+' with that interface added: the attributes the page sets are kept and written on the panel's element.
+Namespace ASP
+    Public Class UpdatePanel
+        Inherits System.Web.UI.UpdatePanel
+        Implements IAttributeAccessor
+
+        Private ReadOnly _attributes As New AttributeCollection(New StateBag(True))
+
+        Public Function GetAttribute(ByVal key As String) As String Implements IAttributeAccessor.GetAttribute
+            Return _attributes(key)
+        End Function
+
+        Public Sub SetAttribute(ByVal key As String, ByVal value As String) Implements IAttributeAccessor.SetAttribute
+            _attributes(key) = value
+        End Sub
+
+        Protected Overrides Sub Render(ByVal writer As HtmlTextWriter)
+            _attributes.AddAttributes(writer)
+            MyBase.Render(writer)
+        End Sub
+    End Class
+End Namespace
