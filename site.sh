@@ -20,6 +20,16 @@ install() {
     [ -d src/node_modules/jquery ] || npm install --prefix src --no-package-lock --no-audit --no-fund
 }
 
+# Creates the database with its sample bills, anew with "fresh", else only where it is missing.
+database() {
+    pg_ctlcluster 15 main status >/dev/null 2>&1 || pg_ctlcluster 15 main start
+    if [ "$1" = fresh ] || [ -z "$(runuser -u postgres -- psql -tAc "SELECT 1 FROM pg_database WHERE datname = 'billing'")" ]; then
+        runuser -u postgres -- psql -q -v ON_ERROR_STOP=1 -c "DROP DATABASE IF EXISTS billing WITH (FORCE)" \
+            -c "DROP ROLE IF EXISTS billing" -c "CREATE ROLE billing LOGIN PASSWORD 'billing'" -c "CREATE DATABASE billing OWNER billing"
+        PGPASSWORD=billing psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U billing -d billing -f db/schema.sql -f db/sample.sql
+    fi
+}
+
 build() {
     dotnet build src/App.vbproj -nologo -v q
 }
@@ -58,7 +68,7 @@ CONF
 }
 
 case "${1:-}" in
-    start) install; build; serve ;;
-    test) install; build; serve; SITE_URL=$url dotnet test tests/Tests.vbproj -nologo ;;
+    start) install; database kept; build; serve ;;
+    test) install; database fresh; build; serve; SITE_URL=$url dotnet test tests/Tests.vbproj -nologo ;;
     *) echo "usage: $0 start|test" >&2; exit 2 ;;
 esac

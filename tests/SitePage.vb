@@ -27,8 +27,8 @@ Public Class SitePage
         For Each f In Fields
             form(f.Key) = f.Value
         Next
-        form("ctl00$ScriptManager1") = Content & "UpdatePanel2|" & target
-        form("__EVENTTARGET") = target
+        form("ctl00$ScriptManager1") = Content & "UpdatePanel2|" & Content & target
+        form("__EVENTTARGET") = Content & target
         form("__EVENTARGUMENT") = argument
         form("__ASYNCPOST") = "true"
         Using client As New WebClient()
@@ -52,7 +52,7 @@ Public Class SitePage
             Dim name As Match = Regex.Match(tag.Value, "name=""([^""]*)""")
             Dim value As Match = Regex.Match(tag.Value, "<option selected=""selected"" value=""([^""]*)""")
             If Not value.Success Then value = Regex.Match(tag.Value, "value=""([^""]*)""|>([^<]*)</textarea>")
-            If name.Success Then Fields(name.Groups(1).Value) = WebUtility.HtmlDecode(value.Groups(1).Value & value.Groups(2).Value)
+            If name.Success AndAlso Not tag.Value.Contains("type=""button""") Then Fields(name.Groups(1).Value) = WebUtility.HtmlDecode(value.Groups(1).Value & value.Groups(2).Value)
         Next
     End Sub
 End Class

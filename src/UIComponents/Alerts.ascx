@@ -1,4 +1,4 @@
 <%@ Control Inherits="Alerts" %>
 <asp:UpdatePanel ID="upAlerts" runat="server">
-    <ContentTemplate><div id="divAlert" runat="server" class="Alert"></div></ContentTemplate>
+    <ContentTemplate><div id="divAlert" runat="server" class="Alert" enableviewstate="false"></div></ContentTemplate>
 </asp:UpdatePanel>
