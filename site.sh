@@ -6,7 +6,6 @@ cd "$(dirname "$0")"
 root=$PWD
 port=${PORT:-8080}
 run=/tmp/billsearch-$port
-export MONO_IOMAP=all
 
 install() {
     local missing=""
@@ -34,10 +33,18 @@ build() {
     dotnet build src/App.vbproj -nologo -v q
 }
 
+# Stops the process whose pid the file holds, and waits until it is gone.
+stop() {
+    local pid
+    pid=$(cat "$1" 2>/dev/null) || return 0
+    kill "$pid" 2>/dev/null || return 0
+    while kill -0 "$pid" 2>/dev/null; do sleep 0.2; done
+}
+
 serve() {
     mkdir -p "$run"
-    [ -f "$run/nginx.pid" ] && nginx -c "$run/nginx.conf" -s stop 2>/dev/null || true
-    [ -f "$run/fastcgi.pid" ] && kill "$(cat "$run/fastcgi.pid")" 2>/dev/null || true
+    stop "$run/nginx.pid"
+    stop "$run/fastcgi.pid"
     cat > "$run/nginx.conf" <<CONF
 pid $run/nginx.pid;
 error_log $run/nginx-error.log;

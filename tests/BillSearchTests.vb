@@ -83,4 +83,31 @@ Public Class BillSearchTests
         Assert.Equal(12, Bills(html).Length)
         Assert.Contains("14 bill(s) found", html)
     End Sub
+
+    ' The grid's row of a bill, from its bill number to the end of the row.
+    Private Shared Function Row(ByVal html As String, ByVal billNo As String) As String
+        Return Regex.Match(html, ">" & billNo & "</td>[\s\S]*?</tr>").Value
+    End Function
+
+    ' Picks the bill in the grid, as the panel's script does, gives the reason and presses Cancel Bill.
+    Private Shared Function CancelBill(ByVal page As SitePage, ByVal billNo As String, ByVal reason As String) As String
+        page.Field("hdbillno") = Regex.Match(Row(page.Html, billNo), "id=""hdfbmcslno"" type=""hidden"" value=""(\d+)""").Groups(1).Value
+        page.Field("txtCancelRemarks") = reason
+        Return page.PostBack("UpdatePanel2", "CancelBill")
+    End Function
+
+    <Fact>
+    Public Sub CancelWithoutAReasonLeavesTheBill()
+        Dim html As String = CancelBill(New SitePage(), "100008", " ")
+        Assert.Contains("Enter the Reason of Cancellation.", html)
+        Assert.DoesNotContain("Cancelled", Row(New SitePage().Html, "100008"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelWithAReasonMarksTheBillCancelled()
+        Dim html As String = CancelBill(New SitePage(), "100011", "Billed to the wrong patient")
+        Assert.Contains("Bill 100011 is cancelled.", html)
+        Assert.Contains("Cancelled</div>", Row(html, "100011"))
+        Assert.Contains("Cancelled</div>", Row(New SitePage().Html, "100011"))
+    End Sub
 End Class

@@ -26,6 +26,8 @@ Public Class BL_BillingHome
             txtFDate.Value = Today.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
             txtTDate.Value = txtFDate.Value
             SearchBills()
+        ElseIf Request.Form("__EVENTTARGET") = UpdatePanel2.UniqueID AndAlso Request.Form("__EVENTARGUMENT") = "CancelBill" Then
+            CancelBill()
         End If
     End Sub
 
@@ -88,7 +90,7 @@ Public Class BL_BillingHome
         End If
         command.CommandText = sql & " ORDER BY b.bmc_slno"
         Dim bills As New DataTable()
-        Using connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Billing").ConnectionString)
+        Using connection As NpgsqlConnection = NewConnection()
             command.Connection = connection
             Using adapter As New NpgsqlDataAdapter(command)
                 adapter.Fill(bills)
@@ -102,6 +104,31 @@ Public Class BL_BillingHome
         Next
         DivRightSummary.InnerText = bills.Rows.Count & " bill(s) found, net total " & FormatNumber(total, CInt(Val(hidDecimal.Value)))
     End Sub
+
+    ' Cancels the bill picked in the grid with the reason given, then shows the same search again.
+    Private Sub CancelBill()
+        If txtCancelRemarks.Value.Trim() = "" Then
+            ShowMessage("Enter the Reason of Cancellation.")
+            Return
+        End If
+        Dim cancelled As Object
+        Using connection As NpgsqlConnection = NewConnection()
+            connection.Open()
+            Using command As New NpgsqlCommand("UPDATE bills SET bmc_cancelled = true, bmc_cancel_reason = @reason, " &
+                                               "bmd_cancel_date = now() WHERE bmc_slno = @slno RETURNING bm_no", connection)
+                command.Parameters.AddWithValue("reason", txtCancelRemarks.Value.Trim())
+                command.Parameters.AddWithValue("slno", CInt(hdbillno.Value))
+                cancelled = command.ExecuteScalar()
+            End Using
+        End Using
+        SearchBills()
+        ShowMessage("Bill " & cancelled & " is cancelled.")
+        ScriptManager.RegisterStartupScript(UpdatePanel2, UpdatePanel2.GetType(), "CloseCancelPanel", "CloseCancelPanel();", True)
+    End Sub
+
+    Private Shared Function NewConnection() As NpgsqlConnection
+        Return New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Billing").ConnectionString)
+    End Function
 
     Private Sub ShowMessage(ByVal message As String)
         CType(Master, BillingHome).ucAlerts.ShowMessage(message)
