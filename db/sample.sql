@@ -4,7 +4,7 @@ INSERT INTO salutations (sac_alias) VALUES ('Mr.'), ('Mrs.'), ('Ms.'), ('Dr.');
 INSERT INTO patients (pt_no, sa_code, ptc_name, ptc_photo) VALUES
     ('P0001', 1, 'John Mathew', 'P0001.png'),
     ('P0002', 2, 'Mary Joseph', ''),
-    ('P0003', 3, 'Anna Thomas', ''),
+    ('P0003', 3, 'Anna <Annie> Thomas', ''),
     ('P0004', 4, 'Rahul Nair', '');
 
 INSERT INTO doctors (do_code, doc_name) VALUES ('D01', 'Dr. Susan George'), ('D02', 'Dr. Paul Varghese');

@@ -653,7 +653,7 @@ Public Class billing_billingsearch_aspx
         Dim container As IDataItemContainer
         Dim target As Label = CType(sender, Label)
         container = CType(target.BindingContainer, IDataItemContainer)
-        target.Text = Convert.ToString(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("PTC_NAME"), CultureInfo.CurrentCulture)
+        target.Text = Convert.ToString(Server.HtmlEncode(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("PTC_NAME")), CultureInfo.CurrentCulture)
     End Sub
 
     <DebuggerNonUserCode()>

@@ -49,6 +49,8 @@ Public Class BillSearchTests
         Assert.Equal({"100002", "100006", "100010", "100014"}, Search(page, "txtPatientName", "MARY"))
         Assert.Equal({"100001", "100005", "100009", "100013"}, Search(page, "txtPatientNo", "P0001"))
         Assert.Contains("src='../Img/Patients/P0001.png'", page.Html)
+        Assert.Equal({"100003", "100007", "100011"}, Search(page, "txtPatientNo", "P0003"))
+        Assert.Contains("Ms. Anna &lt;Annie&gt; Thomas</span>", page.Html)
     End Sub
 
     <Fact>
