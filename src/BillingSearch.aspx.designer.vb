@@ -355,42 +355,36 @@ Public Class billing_billingsearch_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control2(ByVal __ctrl As Control)
-        Dim fromDate As HtmlInputText
-        Dim clearButton As HtmlInputButton
-        Dim toDate, billNo As HtmlInputText
-        Dim billType, criteria As DropDownList
-        Dim amount, patientName, patientNo As HtmlInputText
-        Dim searchButton As HtmlInputButton
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            <table cellspacing=""0"" cellpadding=""0"" style=""width:75%;"">" & vbCrLf & "             <tr>" & vbCrLf & "                <td style=""width:5%;text-align:right;padding-right:10px;"">From</td>" & vbCrLf & "                <td style=""width:10%;"">"))
-        fromDate = __BuildControltxtFDate()
+        Dim fromDate As HtmlInputText = __BuildControltxtFDate()
         parser.AddParsedSubObject(fromDate)
         parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                <td style=""width:5%;text-align:right;padding-right:10px;"">To</td>" & vbCrLf & "                <td style=""width:10%;"">"))
-        toDate = __BuildControltxtTDate()
+        Dim toDate As HtmlInputText = __BuildControltxtTDate()
         parser.AddParsedSubObject(toDate)
         parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                <td style=""width:5%;text-align:right;padding-right:10px;"">Bill#</td>" & vbCrLf & "                <td style=""width:10%;"">"))
-        billNo = __BuildControltxtBillno()
+        Dim billNo As HtmlInputText = __BuildControltxtBillno()
         parser.AddParsedSubObject(billNo)
         parser.AddParsedSubObject(New LiteralControl("</td>               " & vbCrLf & "                <td style=""width:5%;text-align:right;padding-right:10px;"">Bill Type</td>" & vbCrLf & "                <td style=""width:10%;"">"))
-        billType = __BuildControlddlBill()
+        Dim billType As DropDownList = __BuildControlddlBill()
         parser.AddParsedSubObject(billType)
         parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                <td style=""text-align:right;padding-right:10px;"">Net Amount</td>" & vbCrLf & "                <td>" & vbCrLf & "                    "))
-        criteria = __BuildControlddlCriteria()
+        Dim criteria As DropDownList = __BuildControlddlCriteria()
         parser.AddParsedSubObject(criteria)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
-        amount = __BuildControltxtAmount()
+        Dim amount As HtmlInputText = __BuildControltxtAmount()
         parser.AddParsedSubObject(amount)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                </td>" & vbCrLf & "                <td></td>" & vbCrLf & "             </tr>" & vbCrLf & "             <tr>" & vbCrLf & "                <td style=""text-align:right;padding-right:10px;"">Patient Name</td>" & vbCrLf & "                <td colspan=""3"" style="""">"))
-        patientName = __BuildControltxtPatientName()
+        Dim patientName As HtmlInputText = __BuildControltxtPatientName()
         parser.AddParsedSubObject(patientName)
         parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                <td style=""text-align:right;padding-right:10px;"">Patient ID</td>" & vbCrLf & "                <td style="""">"))
-        patientNo = __BuildControltxtPatientNo()
+        Dim patientNo As HtmlInputText = __BuildControltxtPatientNo()
         parser.AddParsedSubObject(patientNo)
         parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                <td colspan=""2"" style=""text-align:right;""> <span class=""Spacer""></span>" & vbCrLf & "                "))
-        searchButton = __BuildControlbtnSearch()
+        Dim searchButton As HtmlInputButton = __BuildControlbtnSearch()
         parser.AddParsedSubObject(searchButton)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                 "))
-        clearButton = __BuildControlbtnClear()
+        Dim clearButton As HtmlInputButton = __BuildControlbtnClear()
         parser.AddParsedSubObject(clearButton)
         parser.AddParsedSubObject(New LiteralControl("                " & vbCrLf & "                 </td>" & vbCrLf & "             </tr>" & vbCrLf & "            </table>" & vbCrLf & "                " & vbCrLf & "               " & vbCrLf & "            "))
     End Sub
@@ -457,10 +451,9 @@ Public Class billing_billingsearch_aspx
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control21(ByVal __ctrl As Control)
         Dim serialLiteral As DataBoundLiteralControl = __BuildControl__control22()
-        Dim serialHidden As HtmlInputHidden
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(serialLiteral)
-        serialHidden = __BuildControl__control23()
+        Dim serialHidden As HtmlInputHidden = __BuildControl__control23()
         parser.AddParsedSubObject(serialHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                        "))
     End Sub
@@ -659,10 +652,9 @@ Public Class billing_billingsearch_aspx
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control44(ByVal __ctrl As Control)
         Dim photoLiteral As DataBoundLiteralControl = __BuildControl__control45()
-        Dim nameLabel As Label
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(photoLiteral)
-        nameLabel = __BuildControl__control46()
+        Dim nameLabel As Label = __BuildControl__control46()
         parser.AddParsedSubObject(nameLabel)
         parser.AddParsedSubObject(New LiteralControl("  " & vbCrLf & "                                                                        "))
     End Sub
@@ -760,10 +752,9 @@ Public Class billing_billingsearch_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control55(ByVal __ctrl As Control)
-        Dim doctorLabel As Label
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                           "))
-        doctorLabel = __BuildControl__control56()
+        Dim doctorLabel As Label = __BuildControl__control56()
         parser.AddParsedSubObject(doctorLabel)
         parser.AddParsedSubObject(New LiteralControl("  " & vbCrLf & "                                                                        "))
     End Sub
@@ -828,10 +819,9 @@ Public Class billing_billingsearch_aspx
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control60(ByVal __ctrl As Control)
         Dim statusLiteral As DataBoundLiteralControl = __BuildControl__control61()
-        Dim serialHidden As HtmlInputHidden
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(statusLiteral)
-        serialHidden = __BuildControl__control62()
+        Dim serialHidden As HtmlInputHidden = __BuildControl__control62()
         parser.AddParsedSubObject(serialHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                        "))
     End Sub
@@ -879,10 +869,9 @@ Public Class billing_billingsearch_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control66(ByVal __ctrl As Control)
-        Dim userLabel As Label
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                           "))
-        userLabel = __BuildControl__control67()
+        Dim userLabel As Label = __BuildControl__control67()
         parser.AddParsedSubObject(userLabel)
         parser.AddParsedSubObject(New LiteralControl("  " & vbCrLf & "                                                                        "))
     End Sub
@@ -914,7 +903,6 @@ Public Class billing_billingsearch_aspx
     Private Sub __BuildControl__control19(ByVal __ctrl As DataControlFieldCollection)
         Dim serialField As TemplateField = __BuildControl__control20()
         __ctrl.Add(serialField)
-        Dim statusField, userField As TemplateField
         Dim dateField As BoundField = __BuildControl__control26()
         __ctrl.Add(dateField)
         Dim billNoField As BoundField = __BuildControl__control29()
@@ -931,9 +919,9 @@ Public Class billing_billingsearch_aspx
         __ctrl.Add(amountField)
         Dim doctorField As TemplateField = __BuildControl__control54()
         __ctrl.Add(doctorField)
-        statusField = __BuildControl__control59()
+        Dim statusField As TemplateField = __BuildControl__control59()
         __ctrl.Add(statusField)
-        userField = __BuildControl__control65()
+        Dim userField As TemplateField = __BuildControl__control65()
         __ctrl.Add(userField)
     End Sub
 
@@ -977,14 +965,12 @@ Public Class billing_billingsearch_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control16(ByVal __ctrl As Control)
-        Dim grid As GridView
-        Dim summary As HtmlGenericControl
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19494, 389, True))
-        grid = __BuildControlgrdBillSearch()
+        Dim grid As GridView = __BuildControlgrdBillSearch()
         parser.AddParsedSubObject(grid)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19883, 529, True))
-        summary = __BuildControlDivRightSummary()
+        Dim summary As HtmlGenericControl = __BuildControlDivRightSummary()
         parser.AddParsedSubObject(summary)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "         "))
     End Sub
@@ -1152,43 +1138,37 @@ Public Class billing_billingsearch_aspx
     Private Sub __BuildControlContent2(ByVal __ctrl As Control)
         __ctrl.ClientIDMode = ClientIDMode.Static
         Dim editRights As HtmlInputHidden = __BuildControlhideditrights()
-        Dim patientNoHeading, billDateHeading, billTypeHeading, netHeading As HtmlGenericControl
-        Dim cancelRemarks As HtmlTextArea
-        Dim billNoHidden, amountHidden, deleteRight, decimalHidden, heightHidden As HtmlInputHidden
-        Dim masterPanel, resultPanel As UpdatePanel
-        Dim loadMessage As UpdateProgress
-        Dim nameHeading, billNoHeading As HtmlGenericControl
         Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         parser.AddParsedSubObject(editRights)
-        deleteRight = __BuildControlhiddelright()
+        Dim deleteRight As HtmlInputHidden = __BuildControlhiddelright()
         parser.AddParsedSubObject(deleteRight)
-        decimalHidden = __BuildControlhidDecimal()
+        Dim decimalHidden As HtmlInputHidden = __BuildControlhidDecimal()
         parser.AddParsedSubObject(decimalHidden)
-        heightHidden = __BuildControlhidHeight()
+        Dim heightHidden As HtmlInputHidden = __BuildControlhidHeight()
         parser.AddParsedSubObject(heightHidden)
-        masterPanel = __BuildControlUpdatepanel_Master1()
+        Dim masterPanel As UpdatePanel = __BuildControlUpdatepanel_Master1()
         parser.AddParsedSubObject(masterPanel)
-        resultPanel = __BuildControlUpdatePanel2()
+        Dim resultPanel As UpdatePanel = __BuildControlUpdatePanel2()
         parser.AddParsedSubObject(resultPanel)
-        loadMessage = __BuildControldivLoadMessage()
+        Dim loadMessage As UpdateProgress = __BuildControldivLoadMessage()
         parser.AddParsedSubObject(loadMessage)
-        nameHeading = __BuildControlname()
+        Dim nameHeading As HtmlGenericControl = __BuildControlname()
         parser.AddParsedSubObject(nameHeading)
-        billNoHeading = __BuildControlbillno()
+        Dim billNoHeading As HtmlGenericControl = __BuildControlbillno()
         parser.AddParsedSubObject(billNoHeading)
-        patientNoHeading = __BuildControlptno()
+        Dim patientNoHeading As HtmlGenericControl = __BuildControlptno()
         parser.AddParsedSubObject(patientNoHeading)
-        billDateHeading = __BuildControlbilldate()
+        Dim billDateHeading As HtmlGenericControl = __BuildControlbilldate()
         parser.AddParsedSubObject(billDateHeading)
-        billTypeHeading = __BuildControlbilltype()
+        Dim billTypeHeading As HtmlGenericControl = __BuildControlbilltype()
         parser.AddParsedSubObject(billTypeHeading)
-        netHeading = __BuildControlnet()
+        Dim netHeading As HtmlGenericControl = __BuildControlnet()
         parser.AddParsedSubObject(netHeading)
-        cancelRemarks = __BuildControltxtCancelRemarks()
+        Dim cancelRemarks As HtmlTextArea = __BuildControltxtCancelRemarks()
         parser.AddParsedSubObject(cancelRemarks)
-        billNoHidden = __BuildControlhdbillno()
+        Dim billNoHidden As HtmlInputHidden = __BuildControlhdbillno()
         parser.AddParsedSubObject(billNoHidden)
-        amountHidden = __BuildControlhidAmount()
+        Dim amountHidden As HtmlInputHidden = __BuildControlhidAmount()
         parser.AddParsedSubObject(amountHidden)
         __ctrl.SetRenderMethodDelegate(New RenderMethod(AddressOf __RenderContent2))
     End Sub
