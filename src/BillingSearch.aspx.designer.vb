@@ -425,9 +425,8 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBind__control22(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(target.BindingContainer, IDataItemContainer)
+        Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
         target.SetDataBoundString(0, Convert.ToString(container.DataItemIndex + 1, CultureInfo.CurrentCulture))
     End Sub
 
@@ -442,9 +441,8 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBinding__control23(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-        container = CType(target.BindingContainer, IDataItemContainer)
+        Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
         target.Value = Convert.ToString(container.DataItemIndex + 1, CultureInfo.CurrentCulture)
     End Sub
 
@@ -532,9 +530,8 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBind__control34(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(target.BindingContainer, IDataItemContainer)
+        Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
         target.SetDataBoundString(0, Convert.ToString(IIf(container.DataItem("BMC_IPOP") = "I", "IP", "OP"), CultureInfo.CurrentCulture))
     End Sub
 
@@ -623,9 +620,7 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBind__control45(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(target.BindingContainer, IDataItemContainer)
         target.SetDataBoundString(0, Convert.ToString(Me.Eval("DO_CODE"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(Me.Eval("PT_NO"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, Convert.ToString(IIf(Me.Eval("PatientPhoto").ToString() = "", "../Img/nophoto.png", Me.Eval("Photo") & Me.Eval("PatientPhoto")), CultureInfo.CurrentCulture))
@@ -643,9 +638,7 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBinding__control46(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As Label = CType(sender, Label)
-        container = CType(target.BindingContainer, IDataItemContainer)
         target.Text = Convert.ToString(Server.HtmlEncode(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("PTC_NAME")), CultureInfo.CurrentCulture)
     End Sub
 
@@ -694,9 +687,8 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBind__control51(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(target.BindingContainer, IDataItemContainer)
+        Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
         target.SetDataBoundString(0, Convert.ToString(FormatNumber(container.DataItem("BMN_NETAMT"), CInt(Val(hidDecimal.Value))), CultureInfo.CurrentCulture))
     End Sub
 
@@ -744,9 +736,7 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBinding__control56(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As Label = CType(sender, Label)
-        container = CType(target.BindingContainer, IDataItemContainer)
         target.Text = Convert.ToString(Me.Eval("DOC_NAME"), CultureInfo.CurrentCulture)
     End Sub
 
@@ -793,9 +783,8 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBind__control61(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(target.BindingContainer, IDataItemContainer)
+        Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
         target.SetDataBoundString(0, Convert.ToString(IIf(container.DataItem("CancelStatus") = "Cancelled", "<div class='Cancelled RowLegend'>Cancelled</div> ", ""), CultureInfo.CurrentCulture))
     End Sub
 
@@ -810,9 +799,8 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBinding__control62(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-        container = CType(target.BindingContainer, IDataItemContainer)
+        Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
         target.Value = Convert.ToString(container.DataItem("BMC_SLNO"), CultureInfo.CurrentCulture)
     End Sub
 
@@ -861,9 +849,7 @@ Public Class billing_billingsearch_aspx
     End Function
 
     Public Sub __DataBinding__control67(ByVal sender As Object, ByVal e As EventArgs)
-        Dim container As IDataItemContainer
         Dim target As Label = CType(sender, Label)
-        container = CType(target.BindingContainer, IDataItemContainer)
         target.Text = Convert.ToString(Me.Eval("UserName"), CultureInfo.CurrentCulture)
     End Sub
 
