@@ -639,7 +639,7 @@ Public Class billing_billingsearch_aspx
 
     Public Sub __DataBinding__control46(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As Label = CType(sender, Label)
-        target.Text = Convert.ToString(Server.HtmlEncode(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("PTC_NAME")), CultureInfo.CurrentCulture)
+        target.Text = Server.HtmlEncode(Me.Eval("SAC_ALIAS").ToString().Replace(".", "") & ". " & Me.Eval("PTC_NAME"))
     End Sub
 
     <DebuggerNonUserCode()>
@@ -689,7 +689,7 @@ Public Class billing_billingsearch_aspx
     Public Sub __DataBind__control51(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
-        target.SetDataBoundString(0, Convert.ToString(FormatNumber(container.DataItem("BMN_NETAMT"), CInt(Val(hidDecimal.Value))), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, FormatNumber(container.DataItem("BMN_NETAMT"), CInt(Val(hidDecimal.Value))))
     End Sub
 
     <DebuggerNonUserCode()>
